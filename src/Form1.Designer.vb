@@ -17,43 +17,36 @@ Partial Class Form1
         '
         Me.Button1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Global.My.MySettings.Default, "Button1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Button1.Location = New System.Drawing.Point(12, 12)
-        Me.Button1.Name = "Button1"
         '
         'Button2
         '
         Me.Button2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Global.My.MySettings.Default, "Button2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Button2.Location = New System.Drawing.Point(12, 41)
-        Me.Button2.Name = "Button2"
         '
         'Button3
         '
         Me.Button3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Global.My.MySettings.Default, "Button3", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Button3.Location = New System.Drawing.Point(12, 70)
-        Me.Button3.Name = "Button3"
         '
         'Button4
         '
         Me.Button4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Global.My.MySettings.Default, "Button4", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Button4.Location = New System.Drawing.Point(12, 99)
-        Me.Button4.Name = "Button4"
         '
         'Button5
         '
         Me.Button5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Global.My.MySettings.Default, "Button5", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Button5.Location = New System.Drawing.Point(12, 128)
-        Me.Button5.Name = "Button5"
         '
         'Button6
         '
         Me.Button6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Global.My.MySettings.Default, "Button6", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Button6.Location = New System.Drawing.Point(12, 157)
-        Me.Button6.Name = "Button6"
         '
         'Button7
         '
         Me.Button7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Global.My.MySettings.Default, "Button7", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Button7.Location = New System.Drawing.Point(12, 186)
-        Me.Button7.Name = "Button7"
         '
         'Form1
         '
@@ -64,7 +57,6 @@ Partial Class Form1
         Me.Controls.Add(Me.Button5)
         Me.Controls.Add(Me.Button6)
         Me.Controls.Add(Me.Button7)
-        Me.Name = "Form1"
         Me.Text = "Form1"
         Me.ResumeLayout(False)
 
